@@ -328,6 +328,51 @@ Partial Public Class Form1
         Return 0
     End Function
 
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' The text boxes are checked before the fields take them, so a rejected entry leaves the
+        ' last result and its fields as they were.
+        NumCheck1 = IsNumeric(TextBox1.Text)
+        NumCheck2 = IsNumeric(TextBox2.Text)
+        NumCheck3 = IsNumeric(TextBox3.Text)
+        If NumCheck1 = False Or NumCheck2 = False Or NumCheck3 = False Then
+            MsgBox(NoNum, vbCritical, ErrorM)
+            Exit Sub
+        End If
+        Company = ComboBox1.Text
+        If CheckBox1.Checked = True Then
+            PriceValuePremium(Price, Ref)
+        Else
+            PriceValueFree(Price, Ref)
+        End If
+        ' A company that no table holds has had its NoCom box already and gets no result.
+        LanC = ComboBox1.Items.Contains(Company)
+        If LanC = False Then
+            Exit Sub
+        End If
+        APD = TextBox1.Text
+        AR = TextBox2.Text
+        NOD = TextBox3.Text
+        ' ChangeLanguage renders Label34 and LabelPA, then calls Goo because LanC is set.
+        ChangeLanguage(Language)
+    End Sub
+
+    ''' <summary>
+    ''' Shows the last counted result in the current language from the stored fields alone, on the
+    ''' Calculator tab and in the Table tab's row. The return value of 0 is not used.
+    ''' </summary>
+    Function Goo()
+        Dim Earnings As Double
+        ' Four decimals hold every rate in the tables and drop the floating-point remainder.
+        Earnings = Math.Round((APD * Price + APD * AR * Ref) * NOD, 4)
+        Label33.Text = RText & " " & Earnings & " " & Cur
+        Label48.Text = Company
+        Label49.Text = APD
+        Label50.Text = AR
+        Label51.Text = NOD
+        Label52.Text = Earnings & " " & Cur
+        Return 0
+    End Function
+
     ''' <summary>
     ''' Looks up the free-account rates for the site named in the Company field. The Price and Ref
     ''' parameters are untyped ByRef, so the results land in whatever variables the caller passes,
