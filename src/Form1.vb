@@ -74,7 +74,9 @@ Partial Public Class Form1
         ' Starts False, so language switches do not call Goo until LanC is set.
         LanC = False
     End Sub
-    Private Sub StatistikyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatistikyToolStripMenuItem.Click
+    Private Sub StatistikyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatistikyToolStripMenuItem.Click,
+        ToolStripMenuItem2.Click, ToolStripMenuItem3.Click, ToolStripMenuItem4.Click, ToolStripMenuItem5.Click, ToolStripMenuItem6.Click, ToolStripMenuItem7.Click, ToolStripMenuItem8.Click, ToolStripMenuItem9.Click, ToolStripMenuItem10.Click, ToolStripMenuItem11.Click,
+        ToolStripMenuItem12.Click, ToolStripMenuItem13.Click, ToolStripMenuItem15.Click, ToolStripMenuItem16.Click, ToolStripMenuItem17.Click, ToolStripMenuItem18.Click, ToolStripMenuItem19.Click, ToolStripMenuItem20.Click, ToolStripMenuItem21.Click
         ' Process.Start with a URL opens it in the default browser, because .NET Framework
         ' defaults UseShellExecute to True. The other link handlers rely on the same behaviour.
         Process.Start("http://www.calc-author.example/statistiky.html")
@@ -97,90 +99,90 @@ Partial Public Class Form1
     Private Sub AutorovyStránkyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutorovyStránkyToolStripMenuItem.Click
         Process.Start("http://www.calc-author.example")
     End Sub
-    Private Sub ČeskyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ČeskyToolStripMenuItem.Click
+    Private Sub ČeskyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ČeskyToolStripMenuItem.Click, ČeskyToolStripMenuItem1.Click
         ' The field is set before the call so that later dialogs and lookups use the new language
         ' too.
         Language = "Czech"
         ChangeLanguage(Language)
     End Sub
-    Private Sub LinkLabel26_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel26.LinkClicked
+    Private Sub LinkLabel26_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel26.LinkClicked, PaidvgToolStripMenuItem.Click
         ' Each link label opens the sign-up page of one site from the company list.
         Process.Start("http://paid.vg/?r=demo_author")
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel1.LinkClicked, AdBuxorgToolStripMenuItem.Click
         Process.Start("http://adbux.org/?r=demo_author")
     End Sub
 
-    Private Sub LinkLabel16_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel16.LinkClicked
+    Private Sub LinkLabel16_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel16.LinkClicked, AdCashorgToolStripMenuItem.Click
         Process.Start("http://adcash.org/reflink.aspx?mid=REFERRAL_ID")
     End Sub
 
-    Private Sub LinkLabel15_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel15.LinkClicked
+    Private Sub LinkLabel15_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel15.LinkClicked, AdverCashnetToolStripMenuItem.Click
         Process.Start("http://www.advercash.net/signup.php?ref=demo_author")
     End Sub
 
-    Private Sub LinkLabel10_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel10.LinkClicked
+    Private Sub LinkLabel10_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel10.LinkClicked, BuxtoToolStripMenuItem.Click
         Process.Start("http://bux.to/?r=demo_author")
     End Sub
 
-    Private Sub LinkLabel25_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel25.LinkClicked
+    Private Sub LinkLabel25_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel25.LinkClicked, BuxGalorecomToolStripMenuItem.Click
         Process.Start("http://www.buxgalore.com/?r=demo_author")
     End Sub
 
-    Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel9.LinkClicked
+    Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel9.LinkClicked, Clix4CoinscomToolStripMenuItem.Click
         Process.Start("http://clix4coins.com/index1.php?ref=demo_author")
     End Sub
 
-    Private Sub LinkLabel8_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel8.LinkClicked
+    Private Sub LinkLabel8_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel8.LinkClicked, ClixHitscomToolStripMenuItem.Click
         Process.Start("http://www.clix-hits.com/?r=demo_author")
     End Sub
 
-    Private Sub LinkLabel7_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
+    Private Sub LinkLabel7_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel7.LinkClicked, CliXnCASHcomToolStripMenuItem.Click
         Process.Start("http://www.clixncash.com/index.php?ref=demo_author")
     End Sub
 
-    Private Sub LinkLabel6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked
+    Private Sub LinkLabel6_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel6.LinkClicked, ClixSencecomToolStripMenuItem.Click
         Process.Start("http://www.clixsense.com/?REFERRAL_ID")
     End Sub
 
-    Private Sub LinkLabel5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
+    Private Sub LinkLabel5_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel5.LinkClicked, DaddyBuxcomToolStripMenuItem.Click
         Process.Start("http://www.daddybux.com/?r=demo_author")
     End Sub
 
-    Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
+    Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel4.LinkClicked, DonkeyMailscomToolStripMenuItem.Click
         Process.Start("http://www.donkeymails.com/pages/index.php?refid=demo_authory")
     End Sub
 
-    Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
+    Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel3.LinkClicked, EnglandBuxorgToolStripMenuItem.Click
         Process.Start("http://englandbux.org/pages/index.php?refid=demo_author")
     End Sub
 
-    Private Sub LinkLabel20_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel20.LinkClicked
+    Private Sub LinkLabel20_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel20.LinkClicked, ExtremeAdsnetToolStripMenuItem.Click
         Process.Start("http://www.extreme-ads.net/?r=demo_author")
     End Sub
 
-    Private Sub LinkLabel19_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel19.LinkClicked
+    Private Sub LinkLabel19_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel19.LinkClicked, LinkGrandcomToolStripMenuItem.Click
         Process.Start("http://www.linkgrand.com/?r=REFERRAL_ID")
     End Sub
 
-    Private Sub LinkLabel14_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel14.LinkClicked
+    Private Sub LinkLabel14_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel14.LinkClicked, PayClicksnetToolStripMenuItem.Click
         Process.Start("http://payclicks.net/?r=demo_author")
     End Sub
 
-    Private Sub LinkLabel13_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel13.LinkClicked
+    Private Sub LinkLabel13_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel13.LinkClicked, PTIndexcomToolStripMenuItem.Click
         Process.Start("http://PTIndex.com/?r=demo_author")
     End Sub
 
-    Private Sub LinkLabel12_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel12.LinkClicked
+    Private Sub LinkLabel12_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel12.LinkClicked, RealBuxcomToolStripMenuItem.Click
         Process.Start("http://www.realbux.com/?r=demo_author")
     End Sub
 
-    Private Sub LinkLabel23_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel23.LinkClicked
+    Private Sub LinkLabel23_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkLabel23.LinkClicked, TitanClickscomToolStripMenuItem.Click
         Process.Start("http://www.titanclicks.com/index.php?ref=demo_author")
     End Sub
 
-    Private Sub AnglickyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnglickyToolStripMenuItem.Click
+    Private Sub AnglickyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnglickyToolStripMenuItem.Click, EnglishToolStripMenuItem.Click
         ' Same order as the Czech handler: set the field first, then relabel.
         Language = "English"
         ChangeLanguage(Language)
