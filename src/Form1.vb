@@ -364,8 +364,7 @@ Partial Public Class Form1
     ''' </summary>
     Function Goo()
         Dim Earnings As Double
-        ' Four decimals hold every rate in the tables and drop the floating-point remainder.
-        Earnings = Math.Round((APD * Price + APD * AR * Ref) * NOD, 4)
+        Earnings = (APD * Price + APD * AR * Ref) * NOD
         Label33.Text = RText & " " & Earnings & " " & Cur
         Label48.Text = Company
         Label49.Text = APD
