@@ -519,7 +519,7 @@ Partial Public Class Form1
             Ref = Price
             AdC = True
         ElseIf Company = "EnglandBux.org" Then
-            Price = (0.0012)
+            Price = (0.012)
             Ref = Price
             AdC = True
         ElseIf Company = "Extreme-Ads.net" Then

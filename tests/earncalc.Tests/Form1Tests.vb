@@ -61,6 +61,9 @@ Public Class Form1Tests
         Assert.That(Form.Label33.Text, [Is].EqualTo("Váš výdělek je 3.39 $"))
         Assert.That(Form.LabelPA.Text, [Is].EqualTo("Ano"))
 
+        Count("EnglandBux.org", True, "10", "0", "30")
+        Assert.That(Form.Label52.Text, [Is].EqualTo("3.6 $"))
+
         Count("Bux.to", False, "10", "5", "30")
         Assert.That(Form.Label52.Text, [Is].EqualTo("18 $"))
         Assert.That(Form.Label34.Text, [Is].EqualTo(" "))
