@@ -71,7 +71,7 @@ Partial Public Class Form1
         NOD = TextBox3.Text
         AdT = "Tento výsledek nemusí být přesný, jelikož ceny reklam mohu být rozdílné"
         RText = "Váš výdělek je"
-        ' Starts False, so language switches do not call Goo until LanC is set.
+        ' Starts False, so language switches do not call ShowEarnings until LanC is set.
         LanC = False
     End Sub
     Private Sub StatistikyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatistikyToolStripMenuItem.Click,
@@ -308,10 +308,10 @@ Partial Public Class Form1
             End If
             Me.Text = "Kalkulačka výdělku 1.20"
         End If
-        ' Goo runs last so it sees the strings just set above. LanC starts False in Form1_Load, so
-        ' Goo is skipped until LanC is set.
+        ' ShowEarnings runs last so it sees the strings just set above. LanC starts False in
+        ' Form1_Load, so ShowEarnings is skipped until LanC is set.
         If LanC = True Then
-            Goo()
+            ShowEarnings()
         End If
         Return 0
     End Function
@@ -354,7 +354,7 @@ Partial Public Class Form1
         APD = TextBox1.Text
         AR = TextBox2.Text
         NOD = TextBox3.Text
-        ' ChangeLanguage renders Label34 and LabelPA, then calls Goo because LanC is set.
+        ' ChangeLanguage renders Label34 and LabelPA, then calls ShowEarnings because LanC is set.
         ChangeLanguage(Language)
     End Sub
 
@@ -362,7 +362,7 @@ Partial Public Class Form1
     ''' Shows the last counted result in the current language from the stored fields alone, on the
     ''' Calculator tab and in the Table tab's row. The return value of 0 is not used.
     ''' </summary>
-    Function Goo()
+    Function ShowEarnings()
         Dim Earnings As Double
         Earnings = (APD * Price + APD * AR * Ref) * NOD
         Label33.Text = RText & " " & Earnings & " " & Cur
