@@ -51,11 +51,9 @@ Partial Public Class Form1
         ComboBox1.Items.Add("RealBux.com")
         ComboBox1.Items.Add("TitanClicks.com")
         Language = "Czech"
-        ' The string literal is converted to Double on assignment. This compiles only with Option
-        ' Strict Off.
-        Price = "0"
+        Price = 0
         Cur = "$"
-        Ref = "0"
+        Ref = 0
         AdC = False
         NoCom = "Není vybrána žádná společnost"
         ErrorM = "Chyba!"
