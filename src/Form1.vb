@@ -189,7 +189,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Rewrites every visible caption and stored message in one pass. The parameter shadows the
     ''' Language field, and callers set the field first so AboutProgram later sees the same choice.
-    ''' The return value of 0 is not used by the shown callers.
+    ''' The return value of 0 is not used by its callers.
     ''' </summary>
     Function ChangeLanguage(ByVal Language)
         If Language = "English" Then
